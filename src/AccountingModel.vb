@@ -171,8 +171,8 @@ Public Class AccountingModel
                 ' A cancelled point or cash-discount transaction is skipped by the recomputation,
                 ' so its id is passed to force the taxes to be recalculated. This must run before
                 ' the general recomputation below, which then sets status against the new total.
-                If dr.TRANSACTION_PAYMENT_STATUS = BaseController.TransactionPaymentStatus.Canceled Then
-                    If dr.TRANSACTION_PAYMENT_METHOD = BaseController.TransactionPaymentMethod.Point Or dr.TRANSACTION_PAYMENT_METHOD = BaseController.TransactionPaymentMethod.DiscountCash Then
+                If dr.TRANSACTION_PAYMENT_STATUS = MvcApplication.TransactionPaymentStatus.Canceled Then
+                    If dr.TRANSACTION_PAYMENT_METHOD = MvcApplication.TransactionPaymentMethod.Point Or dr.TRANSACTION_PAYMENT_METHOD = MvcApplication.TransactionPaymentMethod.DiscountCash Then
                         UpdateInvoiceStatusFromTransactions(dr.INVOICE_ID, dr.TRANSACTION_ID)
                     End If
                 End If
@@ -225,9 +225,9 @@ Public Class AccountingModel
             Dim PaidTotal As Decimal = 0
             For i As Integer = 0 To dt.Rows.Count - 1
                 Dim drTrans As coursedata.transactionRow = dt.Rows(i)
-                If drTrans.TRANSACTION_PAYMENT_STATUS <> BaseController.TransactionPaymentStatus.Canceled Then
+                If drTrans.TRANSACTION_PAYMENT_STATUS <> MvcApplication.TransactionPaymentStatus.Canceled Then
                     Select Case drTrans.TRANSACTION_PAYMENT_METHOD
-                        Case BaseController.TransactionPaymentMethod.Point, BaseController.TransactionPaymentMethod.DiscountCash
+                        Case MvcApplication.TransactionPaymentMethod.Point, MvcApplication.TransactionPaymentMethod.DiscountCash
                             CancelledTotal = CancelledTotal + drTrans.TRANSACTION_AMOUNT
                         Case Else
                             PaidTotal = PaidTotal + drTrans.TRANSACTION_AMOUNT
@@ -235,7 +235,7 @@ Public Class AccountingModel
                 Else
                     If drTrans.TRANSACTION_ID = TransCancelled Then
                         Select Case drTrans.TRANSACTION_PAYMENT_METHOD
-                            Case BaseController.TransactionPaymentMethod.Point, BaseController.TransactionPaymentMethod.DiscountCash
+                            Case MvcApplication.TransactionPaymentMethod.Point, MvcApplication.TransactionPaymentMethod.DiscountCash
                                 CancelItem = True
                         End Select
                     End If
@@ -257,11 +257,11 @@ Public Class AccountingModel
             ' Paid only on an exact match with INVOICE_TOTAL, so a zero total with no payments is
             ' Paid. Any other nonzero sum, including more than the total, is Partially.
             If PaidTotal = dr.INVOICE_TOTAL Then
-                dr.INVOICE_STATUS = BaseController.InvoiceStatus.Paid
+                dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.Paid
             ElseIf PaidTotal = 0 Then
-                dr.INVOICE_STATUS = BaseController.InvoiceStatus.NotPaid
+                dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.NotPaid
             Else
-                dr.INVOICE_STATUS = BaseController.InvoiceStatus.Partially
+                dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.Partially
             End If
             Addinvoice(dr)
 
@@ -364,8 +364,8 @@ Public Class AccountingModel
 
             dr.INVOICE_NUMBER = ""
             dr.INVOICE_REBATE_AMOUNT = 0
-            dr.INVOICE_REBATE_TYPE = BaseController.InvoiceRebateType.NotDef
-            dr.INVOICE_STATUS = BaseController.InvoiceStatus.NotPaid
+            dr.INVOICE_REBATE_TYPE = MvcApplication.InvoiceRebateType.NotDef
+            dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.NotPaid
             dr.INVOICE_SUBTOTAL = 0
             dr.INVOICE_POINT = 0
 
@@ -410,7 +410,7 @@ Public Class AccountingModel
                     l_course_clientRow.CLIENT_ID = ClientId
                     l_course_clientRow.COURSE_ID = course.COURSE_ID
                     l_course_clientRow.COURSE_CLIENT_LAST_MODIFICATION_DATE = Now()
-                    l_course_clientRow.INSCRIPTION_STATUS = BaseController.ScheduleClientStatus.Registered
+                    l_course_clientRow.INSCRIPTION_STATUS = MvcApplication.ScheduleClientStatus.Registered
                     l_course_clientRow.ITEM_CLIENT_ID = Item_Client_Id
                     clientM.Addl_course_client(l_course_clientRow)
                     l_course_clientTable.Clear()
@@ -425,8 +425,8 @@ Public Class AccountingModel
                     Dim l_schedule_clientRow As coursedata.l_schedule_clientRow
                     l_schedule_clientRow = l_schedule_clientTable.Newl_schedule_clientRow
                     l_schedule_clientRow.CLIENT_ID = ClientId
-                    l_schedule_clientRow.SCHEDULE_CLIENT_TYPE = BaseController.ScheduleClientType.RegisteredManual
-                    l_schedule_clientRow.SCHEDULE_CLIENT_STATUS = BaseController.ScheduleClientStatus.Registered
+                    l_schedule_clientRow.SCHEDULE_CLIENT_TYPE = MvcApplication.ScheduleClientType.RegisteredManual
+                    l_schedule_clientRow.SCHEDULE_CLIENT_STATUS = MvcApplication.ScheduleClientStatus.Registered
                     l_schedule_clientRow.SCHEDULE_CLIENT_LAST_MODIFICATION_DATE = Now()
                     l_schedule_clientRow.SCHEDULE_ID = schedule.SCHEDULE_ID
                     clientM.Addl_schedule_client(l_schedule_clientRow)
@@ -443,9 +443,9 @@ Public Class AccountingModel
             dr.INVOICE_TOTAL = dr.INVOICE_SUBTOTAL - dr.INVOICE_REBATE_AMOUNT + dr.INVOICE_TAX_1 + dr.INVOICE_TAX_2
             ' A cart paid wholly with points, or an empty cart, is Paid at once.
             If dr.INVOICE_TOTAL = 0 Then
-                dr.INVOICE_STATUS = BaseController.InvoiceStatus.Paid
+                dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.Paid
             Else
-                dr.INVOICE_STATUS = BaseController.InvoiceStatus.NotPaid
+                dr.INVOICE_STATUS = MvcApplication.InvoiceStatus.NotPaid
             End If
 
             Client.CLIENT_POINT = Total_Point

@@ -451,7 +451,7 @@ Namespace CoursE
                 eMail.BodyEncoding = System.Text.Encoding.UTF8
                 eMail.IsBodyHtml = True
                 Dim sendclient As SmtpClient
-                sendclient = New SmtpClient("mail.coursesite.example")
+                sendclient = New SmtpClient()
                 Dim cred As New cred
                 sendclient.Credentials = cred
 
@@ -476,7 +476,7 @@ Namespace CoursE
             'Version 1.03
             Try
 
-                Dim client As New SmtpClient("mail.coursesite.example", 26)
+                Dim client As New SmtpClient()
                 Dim cred As New cred
                 client.Credentials = cred
                 client.Send(eMail)
@@ -860,6 +860,9 @@ Namespace CoursE
             End Function
 
         End Class
+        Public Enum ErrorLogLevel
+            [Error] = 1
+        End Enum
         Public Enum SessionKey
             CourseFilter
             ClientFilter

@@ -3,6 +3,7 @@ Module Extension
     ''' <summary>
     ''' Compares with =, not by reference; an empty collection gives False.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Function FindIn(col As Collection, obj As Object) As Boolean
 
         For i As Integer = 1 To col.Count

@@ -27,8 +27,14 @@ Partial Public Class MvcApplication
         RegisterRoutes(RouteTable.Routes)
     End Sub
 
+    Shared Sub RegisterRoutes(ByVal routes As RouteCollection)
+        routes.IgnoreRoute("{resource}.axd/{*pathInfo}")
+        routes.MapRoute("Default", "{controller}/{action}/{id}", New With {.controller = "Login", .action = "Index", .id = UrlParameter.Optional})
+    End Sub
+
 
     Public Enum InvoiceRebateType
+        NotDef = 0
         MoneyBeforeTax = 1
         MoneyAfterTax
         PercentBeforeTax

@@ -26,7 +26,7 @@ Namespace CoursE.CoursE
 
                 If IsNothing(transactionitem) Then
                     transactionitem = transactionlist.NewtransactionRow()
-                    transactionitem.TRANSACTION_PAYMENT_METHOD = coursedata.eTRANSACTION_PAYMENT_METHOD.CREDITCARD
+                    transactionitem.TRANSACTION_PAYMENT_METHOD = MvcApplication.TransactionPaymentMethod.Paypal
                     transactionitem.TRANSACTION_AMOUNT = Convert.ToDecimal(collection.Item("mc_gross"), System.Globalization.CultureInfo.InvariantCulture)
                     transactionitem.TRANSACTION_CREATION_DATE = Now()
                     transactionitem.TRANSACTION_LAST_MODIFICATION_DATE = Now()
@@ -37,9 +37,9 @@ Namespace CoursE.CoursE
                 End If
 
                 If collection.Item("payment_status") = "Completed" Then
-                    transactionitem.TRANSACTION_PAYMENT_STATUS = coursedata.eTRANSACTION_PAYMENT_STATUS.CONFIRMED
+                    transactionitem.TRANSACTION_PAYMENT_STATUS = MvcApplication.TransactionPaymentStatus.Confirmed
                 Else
-                    transactionitem.TRANSACTION_PAYMENT_STATUS = coursedata.eTRANSACTION_PAYMENT_STATUS.UNCONFIRMED
+                    transactionitem.TRANSACTION_PAYMENT_STATUS = MvcApplication.TransactionPaymentStatus.WaitConfirmation
                 End If
                 accountingmodel.Addtransaction(transactionitem)
             Catch ex As Exception

@@ -247,6 +247,8 @@ Namespace CoursE.CoursE
                     Return AccoundModel.AddAccounting(dr)
                 Case Is = "site"
                     Return AccoundModel.AddSite(dr)
+                Case Is = "transaction"
+                    Return AccoundModel.Addtransaction(dr)
             End Select
         End Function
     End Class

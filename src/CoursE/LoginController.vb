@@ -61,11 +61,11 @@ Namespace CoursE.CoursE
 			End If
 			Dim user As coursedata.clientRow = Session("user_info")
 			Select Case user.CLIENT_TYPE
-				Case MvcApplication.ClientType.CLIENT_ELEVE
+				Case MvcApplication.ClientType.User
 					Return Me.RedirectToAction("Welcome_client", "Client")
-				Case MvcApplication.ClientType.CLIENT_ENSEIGNANT
+				Case MvcApplication.ClientType.Teacher
 					Return Me.RedirectToAction("Welcome_teacher", "Client")
-				Case MvcApplication.ClientType.CLIENT_SUPERUSER
+				Case MvcApplication.ClientType.Admin
 					Return Me.RedirectToAction("Welcome_admin", "Client")
 				Case Else
 					Return RedirectToAction("../Client/Details/" & user.CLIENT_ID)
