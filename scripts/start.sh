@@ -24,8 +24,9 @@ nohup "$ROOT/stubs/mailserver" $MAIL_PORT >> "$RUN/mail.log" 2>&1 &
 echo $! > "$RUN/mail.pid"
 
 rm -f "$RUN/mod_mono.sock"
-PATH="$ROOT/stubs:$PATH" nohup mod-mono-server4 --filename "$RUN/mod_mono.sock" \
-  --applications "$APP_PATH:$ROOT/src" --nonstop > "$RUN/mono.log" 2>&1 &
+# mod-mono-server4 ends when Web.config changes: it runs again at once, in its own process group.
+PATH="$ROOT/stubs:$PATH" setsid bash -c "umask 0; while :; do mod-mono-server4 --filename '$RUN/mod_mono.sock' \
+  --applications '$APP_PATH:$ROOT/src' --nonstop; sleep 1; done" > "$RUN/mono.log" 2>&1 &
 echo $! > "$RUN/mono.pid"
 for i in $(seq 1 100); do [ -S "$RUN/mod_mono.sock" ] && break; sleep 0.2; done
 chmod 777 "$RUN/mod_mono.sock"
