@@ -8,6 +8,8 @@ RUN=$ROOT/.run
 APP_PATH=/course_dravodor_dev
 PORT=${PORT:-8080}
 MAIL_PORT=2525
+# The socket lies outside the checkout, so that Apache (www-data) reaches it wherever the checkout lies.
+SOCK=/tmp/course_dravodor_dev-mod_mono.sock
 mkdir -p "$RUN"
 export MONO_IOMAP=all DOTNET_CLI_HOME=$RUN HOME=$RUN VBNC_LOG=$RUN/vbnc.log
 
@@ -23,14 +25,14 @@ mysql < "$ROOT/db/schema.sql"
 nohup "$ROOT/stubs/mailserver" $MAIL_PORT >> "$RUN/mail.log" 2>&1 &
 echo $! > "$RUN/mail.pid"
 
-rm -f "$RUN/mod_mono.sock"
+rm -f "$SOCK"
 # mod-mono-server4 ends when Web.config changes: it runs again at once, in its own process group.
-PATH="$ROOT/stubs:$PATH" setsid bash -c "umask 0; while :; do mod-mono-server4 --filename '$RUN/mod_mono.sock' \
+PATH="$ROOT/stubs:$PATH" setsid bash -c "umask 0; while :; do mod-mono-server4 --filename '$SOCK' \
   --applications '$APP_PATH:$ROOT/src' --nonstop; sleep 1; done" > "$RUN/mono.log" 2>&1 &
 echo $! > "$RUN/mono.pid"
-for i in $(seq 1 100); do [ -S "$RUN/mod_mono.sock" ] && break; sleep 0.2; done
-chmod 777 "$RUN/mod_mono.sock"
-chmod o+x "$RUN"
+for i in $(seq 1 100); do [ -S "$SOCK" ] && break; sleep 0.2; done
+chmod 777 "$SOCK"
+
 
 cat > "$RUN/apache.conf" <<CONF
 ServerRoot /etc/apache2
@@ -46,7 +48,7 @@ LoadModule mime_module /usr/lib/apache2/modules/mod_mime.so
 LoadModule mono_module /usr/lib/apache2/modules/mod_mono.so
 TypesConfig /etc/mime.types
 MonoRunXSP default False
-MonoUnixSocket default $RUN/mod_mono.sock
+MonoUnixSocket default $SOCK
 <Location $APP_PATH>
   SetHandler mono
   Require all granted

@@ -94,6 +94,7 @@ Partial Public Class ClientModel
 
         _adapter.Connection = _con
         _adapter.Fill(_table)
+        _table.CaseSensitive = True
 
         Return _table.Select((" CLIENT_USER_NAME = " & FilterLiteral(UserName.ToString) & " AND CLIENT_USER_PASSWORD = " & FilterLiteral(Password.ToString)))
     End Function
