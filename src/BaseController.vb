@@ -581,27 +581,27 @@ Namespace CoursE
                             Dim inValues() As String
                             inValues = searchf.FilterValue.Split(",")
                             For temp2 = 0 To inValues.Length - 1
-                                inValues(temp2) = "'" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(inValues(temp2).Trim) & "'"
+                                inValues(temp2) = "'" & inValues(temp2).Trim.Replace("'", "''") & "'"
                             Next
                             GetQuery &= " IN (" & String.Join(",", inValues) & ") "
                         Case SearchFilterElement.enumElementType.LikeText
-                            GetQuery &= " LIKE '%" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(searchf.FilterValue) & "%' "
+                            GetQuery &= " LIKE '%" & searchf.FilterValue.Replace("'", "''") & "%' "
                         Case SearchFilterElement.enumElementType.LikeMultipleValue
                             Dim listTitle() As String
                             listTitle = searchf.FilterValue.Split(",")
                             str = " LIKE "
                             For temp1 = 0 To listTitle.Length - 1
                                 If listTitle(temp1) <> "" Then
-                                    GetQuery &= str & " '%," & MySql.Data.MySqlClient.MySqlHelper.EscapeString(listTitle(temp1)) & ",%' "
+                                    GetQuery &= str & " '%," & listTitle(temp1).Replace("'", "''") & ",%' "
                                     str = " AND " & searchf.FieldName & " LIKE "
                                 End If
                             Next
                         Case SearchFilterElement.enumElementType.SmallerValue
-                            GetQuery &= " > '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(searchf.FilterValue) & "' "
+                            GetQuery &= " > '" & searchf.FilterValue.Replace("'", "''") & "' "
                         Case SearchFilterElement.enumElementType.BiggerValue
-                            GetQuery &= " < '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(searchf.FilterValue) & "' "
+                            GetQuery &= " < '" & searchf.FilterValue.Replace("'", "''") & "' "
                         Case SearchFilterElement.enumElementType.LikeTextExact
-                            GetQuery &= " LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(searchf.FilterValue) & "' "
+                            GetQuery &= " LIKE '" & searchf.FilterValue.Replace("'", "''") & "' "
                     End Select
 
                 Next
@@ -744,7 +744,7 @@ Namespace CoursE
                     If NewItem.ITEM_INFO.ITEM_POINT > 0 Then TotalPointValue += NewItem.ITEM_INFO.ITEM_PRICE
                 End If
                 TotalCartValue += NewItem.ITEM_INFO.ITEM_PRICE
-                ITEM_LIST.Add(NewItem, ITEM_LIST.Count)
+                ITEM_LIST.Add(NewItem)
                 Return 1
             End Function
             Function RemoveItem(ByVal Index As Integer) As Integer
