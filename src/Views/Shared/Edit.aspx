@@ -1,0 +1,8 @@
+<%@ Page Title="" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server">
+<h2>Modifier la fiche n° <%= Html.Encode(ViewContext.RouteData.Values("id"))%></h2>
+<form method="post" action="<%= Url.Action("Edit", New With {.id = ViewContext.RouteData.Values("id")})%>">
+<input type="submit" value="Enregistrer" />
+</form>
+<p><%= Html.ActionLink("Retour à la liste", "Index")%></p>
+</asp:Content>
