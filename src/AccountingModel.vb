@@ -250,7 +250,7 @@ Public Class AccountingModel
                 ' 111.98.
                 dr.INVOICE_TAX_1 = (dr.INVOICE_SUBTOTAL - CancelledTotal) * 0.05
                 dr.INVOICE_TAX_2 = (dr.INVOICE_SUBTOTAL - CancelledTotal) * 0.09975
-                dr.INVOICE_TOTAL = dr.INVOICE_SUBTOTAL + dr.INVOICE_TAX_1 + dr.INVOICE_TAX_2
+                dr.INVOICE_TOTAL = Math.Round(dr.INVOICE_SUBTOTAL + dr.INVOICE_TAX_1 + dr.INVOICE_TAX_2, 2, MidpointRounding.AwayFromZero)
             End If
 
 
@@ -429,6 +429,7 @@ Public Class AccountingModel
                     l_schedule_clientRow.SCHEDULE_CLIENT_STATUS = MvcApplication.ScheduleClientStatus.Registered
                     l_schedule_clientRow.SCHEDULE_CLIENT_LAST_MODIFICATION_DATE = Now()
                     l_schedule_clientRow.SCHEDULE_ID = schedule.SCHEDULE_ID
+                    l_schedule_clientRow.ITEM_CLIENT_ID = Item_Client_Id
                     clientM.Addl_schedule_client(l_schedule_clientRow)
                     l_schedule_clientTable.Clear()
                     l_schedule_clientTable = Nothing

@@ -341,6 +341,7 @@ Public Class CourseModel
     ''' </summary>
     Public Function GetSubInfo(ByVal Table As String) As coursedata
         GetSubInfo = New coursedata
+        GetSubInfo.Relations.Clear()
         GetSubInfo.Tables.Clear()
 
         Select Case Table

@@ -3,7 +3,7 @@ Namespace CoursE
 ''' User control with no server-side properties or load logic.
 ''' </summary>
 Public Class NumericInput
-    Inherits System.Web.UI.UserControl
+    Inherits System.Web.Mvc.ViewUserControl
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 

@@ -1,6 +1,6 @@
 Namespace CoursE
 Public Class TimePicker1
-    Inherits System.Web.UI.UserControl
+    Inherits System.Web.Mvc.ViewUserControl
 
     Private _Value As String
     Private _Name As String

@@ -19,7 +19,7 @@ Namespace CoursE.CoursE
                 Dim transactionitem As coursedata.transactionRow = Nothing
 
                 For i As Integer = 0 To transactionlist.Rows.Count - 1
-                    If transactionlist.Rows(i).Item("TRANSACTION_CONFIRMATION") = collection.Item("auth_id") Then
+                    If transactionlist.Rows(i).Item("TRANSACTION_CONFIRMATION").ToString = collection.Item("auth_id") Then
                         transactionitem = transactionlist.Rows(i)
                     End If
                 Next

@@ -321,6 +321,7 @@ Public Class CourseController
                     listingCtrl.AddSub(Nothing, Nothing, datarow)
             End Select
 
+            TempData.Remove("Message")
             TempData.Add("Message", "La création de votre compte a été complétée avec succès")
             Return RedirectToAction("Index")
 

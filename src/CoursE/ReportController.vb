@@ -23,7 +23,7 @@ Namespace CoursE.CoursE
 				Return Me.RedirectToAction("Index", "Login")
 			End If
 			Dim mymodel As New AccountingModel
-			Dim mytable As coursedata.transactionDataTable = mymodel.GettransactionInfo
+			Dim mytable As coursedata.transactionDataTable = mymodel.GettransactionByDate(Now.Date)
 
 			ViewData.Add("transactiontable", mytable)
 			ViewData.Add("dayd", Now.Date)

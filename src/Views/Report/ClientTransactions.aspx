@@ -1,0 +1,6 @@
+<%@ Page Title="" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server">
+<h2>Transactions par client</h2>
+<p>Aucune donnée pour ce rapport.</p>
+<p><%= Html.ActionLink("Retour aux rapports", "Index", "Report")%></p>
+</asp:Content>
