@@ -48,7 +48,7 @@
 <table>
 <tr><th>Code</th><th>Description</th><th>Prix</th><th>Vente</th><th>Actif</th></tr>
 <tr><td><%= Html.Encode(it.ITEM_CODE)%></td><td><%= Html.Encode(it("ITEM_DESCRIPTION"))%></td><td><%= Format(it.ITEM_PRICE, "0.00")%> $</td>
-<td><%= Format(it("ITEM_SALE_START"), "yyyy-MM-dd")%> - <%= Format(it("ITEM_SALE_END"), "yyyy-MM-dd")%></td><td><%= IIf(it.ITEM_ACTIVE, "oui", "non")%></td></tr>
+<td><%= String.Format("{0:yyyy-MM-dd} - {1:yyyy-MM-dd}", it("ITEM_SALE_START"), it("ITEM_SALE_END"))%></td><td><%= IIf(it.ITEM_ACTIVE, "oui", "non")%></td></tr>
 </table>
 <% End If%>
 
