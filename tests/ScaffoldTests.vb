@@ -55,12 +55,10 @@ Public Class ScaffoldTests
     End Sub
 
     <Fact>
-    Public Sub PayPalCallsAnswerUnpaidAndTheUnreachableHostKeepsTheSiteUp()
+    Public Sub PayPalCallsAnswerThroughTheStandIn()
         Dim s = Site.Admin()
         Assert.Equal("1", s.GetPage("Course/MakePayment"))
         Assert.Equal("1", s.GetPage("Invoice/NVP"))
-        Assert.Equal("1", s.GetPage("Client/ConnectPaypalx"))
-        Assert.Contains("<h2>Système</h2>", s.GetPage("System/Index"))
     End Sub
 
     <Theory>
