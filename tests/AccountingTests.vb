@@ -25,6 +25,33 @@ Public Class AccountingTests
     End Sub
 
     <Fact>
+    Public Sub AnAccountAndASiteSentWithTheBoxUncheckedAreListedInactive()
+        Dim s = Site.Admin()
+        For Each x In {New With {.create = "Create", .prefix = "ACCOUNTING"}, New With {.create = "CreateSite", .prefix = "SITE"}}
+            Dim code = Site.Unique("K")
+            ' a browser sends the form's hidden field alone for an unchecked box
+            Assert.Contains("<input type=""hidden"" name=""" & x.prefix & "_ACTIVE"" value=""off"" />", s.GetPage("Accounting/" & x.create))
+            Dim list = s.Post("Accounting/" & x.create, x.prefix & "_CODE", code, x.prefix & "_DESCRIPTION", "desc " & code, x.prefix & "_ACTIVE", "off")
+            Assert.Matches("(?s)" & code & "</td>(?:(?!</tr>).)*<td>non</td>", list)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ReportsShowTheInvoiceThePaymentsOfItsClientAndTheItemsSold()
+        Dim s = Site.Admin()
+        Dim ref = NewSessionAndAccount(s)
+        Dim a = Site.Unique("I"), b = Site.Unique("I"), last = Site.Unique("N")
+        Dim invoice = Checkout(s, NewClient(s, last), NewItem(s, a, "10", "0", ref), NewItem(s, b, "30", "0", ref))
+        s.Post("Invoice/AddTransactions", "id", invoice, "transaction", "1", "amount", "15", "point", "0")
+        s.Post("Invoice/AddTransactions", "id", invoice, "transaction", "1", "amount", "5", "point", "0")
+        Assert.Matches("(?s)Invoice/Details/" & invoice & """(?:(?!</tr>).)*<td>45.99 \$</td>\s*<td>Partiellement payée</td>", s.GetPage("Report/Sales"))
+        Assert.Matches(last & "</td>\s*<td>2</td>\s*<td>20.00 \$</td>", s.GetPage("Report/ClientTransactions"))
+        Dim items = s.GetPage("Report/ItemSales")
+        Assert.Matches(a & "</a></td>\s*<td>[^<]*</td>\s*<td>10.00 \$</td>\s*<td>1</td>", items)
+        Assert.Matches(b & "</a></td>\s*<td>[^<]*</td>\s*<td>30.00 \$</td>\s*<td>1</td>", items)
+    End Sub
+
+    <Fact>
     Public Sub TransactionCreatedForAnInvoiceShowsInItsListAndDetailsAndPaysTheInvoice()
         Dim s = Site.Admin()
         Dim invoice = NewInvoice(s, "50")

@@ -29,7 +29,7 @@ Public Class CourseTests
         admin.Post("Course/CreateZone", "ZONE_CODE", zone, "ZONE_ACTIVE", "on")
         Dim form As String = admin.GetPage("Course/Create")
         Return New List(Of String) From {"SESSION_ID", OptionValue(form, session), "SITE_ID", siteId, "ZONE_ID", OptionValue(form, zone),
-            "VENUE_ID", "NULL", "EMPLOYEE_ID", "NULL", "CATEGORY_ID", OptionValue(form, cats(0)), "CATEGORY_ID", OptionValue(form, cats(1)),
+            "VENUE_ID", NewVenue(admin, Site.Unique("ven")), "EMPLOYEE_ID", "NULL", "CATEGORY_ID", OptionValue(form, cats(0)), "CATEGORY_ID", OptionValue(form, cats(1)),
             "iteminfo_ACCOUNTING_ID", OptionValue(form, account)}
     End Function
 
@@ -67,6 +67,7 @@ Public Class CourseTests
         Assert.EndsWith("/Course", admin.LastUrl)
         Dim id As String = CourseId(list, code)
         Assert.NotEqual("", id)
+        Assert.DoesNotContain("(aucun)", Regex.Match(admin.GetPage("Course/Create"), "<select name=""VENUE_ID"">.*?</select>").Value)
 
         Dim details As String = admin.GetPage("Course/Details/" & id)
         For Each day As String In {"2027-01-04", "2027-01-11", "2027-01-18"}
@@ -129,14 +130,24 @@ Public Class CourseTests
         Dim id As String = CourseId(PostCourse(admin, References(admin, cats), code, AsItem("20")), code)
         Dim seances As MatchCollection = Regex.Matches(admin.GetPage("Course/Details/" & id), "Attendance\?Schedule_id=(\d+)")
         Dim user As String = ClientTests.CreateClient(admin, 1, "att")
+        Dim clientId As String = ClientTests.ClientId(admin, user)
 
-        admin.Post("Schedule/SelectClient", "Client", ClientTests.ClientId(admin, user))
+        admin.Post("Schedule/SelectClient", "Client", clientId)
         admin.GetPage("Item/ItemSelectSeance/" & seances(1).Groups(1).Value)
         admin.Post("Invoice/Create")
         Assert.Contains("/Invoice/Details/", admin.LastUrl)
 
         Assert.Contains(user & " Essai", admin.GetPage("Course/Attendance?Schedule_id=" & seances(1).Groups(1).Value))
         Assert.DoesNotContain(user, admin.GetPage("Course/Attendance?Schedule_id=" & seances(0).Groups(1).Value))
+
+        ' the bought seance shows its course on the client's record, welcome screen and schedule
+        Dim page As String = admin.GetPage("Client/Details/" & clientId)
+        Assert.Contains("<td>" & code & "</td>", page.Substring(page.IndexOf("Séances inscrites"), page.IndexOf("Articles achetés") - page.IndexOf("Séances inscrites")))
+        Dim pupil As Site = Site.SignedIn(user, "pw" & user)
+        page = pupil.GetPage("Client/Welcome_client")
+        Assert.Contains("<td>" & code & "</td>", page.Substring(page.IndexOf("Mes séances"), page.IndexOf("Cours offerts") - page.IndexOf("Mes séances")))
+        page = pupil.GetPage("Schedule/Index")
+        Assert.Contains("<td>" & code & "</td>", page.Substring(page.IndexOf("Séances du client"), page.IndexOf("Articles à acheter") - page.IndexOf("Séances du client")))
     End Sub
 
     <Fact>

@@ -111,6 +111,8 @@ Public Class ScheduleTests
                   "COURSE_IS_ITEM", "on", "iteminfo_ACCOUNTING_ID", ref(1), "iteminfo_ITEM_PRICE", "8",
                   "iteminfo_ITEM_SALE_START", "2020-01-01", "iteminfo_ITEM_SALE_END", "2030-12-31")
         Dim seance = IdAfter(s.GetPage("Schedule/Scanner"), code, "Schedule_id=(\d+)")
+        Dim index = s.GetPage("Schedule/Index")
+        Assert.Contains(code, index.Substring(index.IndexOf("Séances à la carte"), index.IndexOf("Articles à acheter") - index.IndexOf("Séances à la carte")))
         Dim cartText = Cart(s.GetPage("Item/ItemSelectSeance/" & seance))
         Assert.Contains(code, cartText)
         Assert.Contains("Séance du", cartText)

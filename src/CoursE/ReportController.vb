@@ -15,6 +15,8 @@ Namespace CoursE.CoursE
 			If MyBase.RefuseAccess(Nothing) Then
 				Return Me.RedirectToAction("Index", "Login")
 			End If
+			Dim mymodel As New AccountingModel
+			ViewData.Add("invoicetable", mymodel.GetInvoiceInfo())
 			Return View()
 		End Function
 
@@ -46,6 +48,8 @@ Namespace CoursE.CoursE
 			If MyBase.RefuseAccess(Nothing) Then
 				Return Me.RedirectToAction("Index", "Login")
 			End If
+			Dim mymodel As New AccountingModel
+			ViewData.Add("transactiontable", mymodel.GettransactionInfo())
 			Return View()
 		End Function
 
@@ -53,6 +57,9 @@ Namespace CoursE.CoursE
 			If MyBase.RefuseAccess(Nothing) Then
 				Return Me.RedirectToAction("Index", "Login")
 			End If
+			Dim mymodel As New ItemModel
+			ViewData.Add("itemclienttable", mymodel.GetL_Item_ClientInfo())
+			ViewData.Add("itemtable", mymodel.GetItemInfo())
 			Return View()
 		End Function
 

@@ -216,7 +216,7 @@ Partial Public Class ScheduleController
             ViewData.Add("tableinscription", l_course_client)
             ViewData.Add("tableinscriptionseance", scheduleclient)
         End If
-        Dim schedulesel As coursedata.scheduleDataTable = courseModel.GetscheduleByDate(CDate("2014-04-07"))
+        Dim schedulesel As coursedata.scheduleDataTable = courseModel.GetscheduleByDate(Now.Date)
         ViewData.Add("CourseList", schedulesel)
         ViewData.Add("tableclient", Clients.DefaultView)
         ViewData.Add("tablecourse", DT.DefaultView)
@@ -259,7 +259,7 @@ Partial Public Class ScheduleController
             ViewData.Add("tableinscription", l_course_client)
             ViewData.Add("tableinscriptionseance", scheduleclient)
         End If
-        Dim schedulesel As coursedata.scheduleDataTable = courseModel.GetscheduleByDate(CDate("2014-04-07"))
+        Dim schedulesel As coursedata.scheduleDataTable = courseModel.GetscheduleByDate(Now.Date)
         ViewData.Add("CourseList", schedulesel)
         ViewData.Add("tableclient", Clients.DefaultView)
         ViewData.Add("tablecourse", DT.DefaultView)

@@ -6,7 +6,7 @@
 <table>
 <tr><td>Code</td><td><input type="text" name="ACCOUNTING_CODE" value="<%= vc.ParseDrToControl("accounting", "ACCOUNTING_CODE") %>" /></td></tr>
 <tr><td>Description</td><td><textarea name="ACCOUNTING_DESCRIPTION" rows="3" cols="40"><%= vc.ParseDrToControl("accounting", "ACCOUNTING_DESCRIPTION") %></textarea></td></tr>
-<tr><td>Actif</td><td><input type="checkbox" name="ACCOUNTING_ACTIVE"<%= vc.ParseDrToControl("accounting", "ACCOUNTING_ACTIVE", 2) %> /></td></tr>
+<tr><td>Actif</td><td><input type="checkbox" name="ACCOUNTING_ACTIVE"<%= vc.ParseDrToControl("accounting", "ACCOUNTING_ACTIVE", 2) %> /><input type="hidden" name="ACCOUNTING_ACTIVE" value="off" /></td></tr>
 </table>
 <input type="submit" value="Créer" />
 </form>

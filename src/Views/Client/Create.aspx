@@ -30,7 +30,7 @@
               End If%>
            </select></p>
         <p><label for="CLIENT_ACTIVE">Actif</label>
-           <input type="checkbox" id="CLIENT_ACTIVE" name="CLIENT_ACTIVE"<%= v.ParseDrToControl("client", "CLIENT_ACTIVE", 2) %> /></p>
+           <input type="checkbox" id="CLIENT_ACTIVE" name="CLIENT_ACTIVE"<%= v.ParseDrToControl("client", "CLIENT_ACTIVE", 2) %> /><input type="hidden" name="CLIENT_ACTIVE" value="off" /></p>
         <p><input type="submit" value="Créer le client" /></p>
     </form>
     <p><%= Html.ActionLink("Retour à la liste", "Index", "Client")%></p>

@@ -28,15 +28,15 @@
        Dim keys As String() = {"inscriptionsession", "inscriptionseance", "item", "invoice", "attendance"}
        Dim titles As String() = {"Cours inscrits", "Séances inscrites", "Articles achetés", "Factures", "Séances données (présences)"}
        Dim cols As String()() = {New String() {"COURSE_ID", "COURSE_CODE", "COURSE_DESCRIPTION", "COURSE_D_O_W", "COURSE_START_HOUR", "COURSE_END_HOUR", "EMPLOYEE_NAME", "VENUE_NAME"}, _
-                                 New String() {"SCHEDULE_ID", "COURSE_NAME", "SCHEDULE_START", "SCHEDULE_END", "EMPLOYEE_NAME", "SCHEDULE_STATUS"}, _
+                                 New String() {"SCHEDULE_ID", "COURSE_CODE", "COURSE_DESCRIPTION", "SCHEDULE_START", "SCHEDULE_END", "SCHEDULE_STATUS"}, _
                                  New String() {"ITEM_ID", "ITEM_CODE", "ITEM_DESCRIPTION", "ITEM_PRICE"}, _
                                  New String() {"INVOICE_ID", "INVOICE_NUMBER", "INVOICE_DATE", "INVOICE_TOTAL", "INVOICE_STATUS"}, _
-                                 New String() {"SCHEDULE_ID", "COURSE_NAME", "SCHEDULE_START", "SCHEDULE_END", "INSCRIPTION_COUNT", "SCHEDULE_STATUS"}}
+                                 New String() {"SCHEDULE_ID", "COURSE_CODE", "COURSE_DESCRIPTION", "SCHEDULE_START", "SCHEDULE_END", "SCHEDULE_STATUS"}}
        Dim heads As String()() = {New String() {"No", "Cours", "Description", "Jour", "Début", "Fin", "Enseignant", "Lieu"}, _
-                                  New String() {"No", "Cours", "Début", "Fin", "Enseignant", "État"}, _
+                                  New String() {"No", "Cours", "Description", "Début", "Fin", "État"}, _
                                   New String() {"No", "Article", "Description", "Prix"}, _
                                   New String() {"No", "Numéro", "Date", "Total", "État"}, _
-                                  New String() {"No", "Cours", "Début", "Fin", "Inscrits", "État"}}
+                                  New String() {"No", "Cours", "Description", "Début", "Fin", "État"}}
        Dim days As String() = {"Lundi", "Mardi", "Mercredi", "Jeudi", "Vendredi", "Samedi", "Dimanche"}
        For k As Integer = 0 To keys.Length - 1
            Dim lst As System.Data.DataTable = CType(ViewData(keys(k)), System.Data.DataTable)%>

@@ -40,14 +40,14 @@
     <p>Aucune.</p>
     <% Else%>
     <table class="tableinscriptionseance">
-        <tr><th>No</th><th>Cours</th><th>Début</th><th>Fin</th><th>Enseignant</th><th>État</th></tr>
+        <tr><th>No</th><th>Cours</th><th>Description</th><th>Début</th><th>Fin</th><th>État</th></tr>
         <% For Each s As System.Data.DataRow In seances.Rows%>
         <tr>
             <td><%= s("SCHEDULE_ID")%></td>
-            <td><%= Html.Encode(s("COURSE_NAME").ToString)%></td>
+            <td><%= Html.Encode(s("COURSE_CODE").ToString)%></td>
+            <td><%= Html.Encode(s("COURSE_DESCRIPTION").ToString)%></td>
             <td><%= s("SCHEDULE_START")%></td>
             <td><%= s("SCHEDULE_END")%></td>
-            <td><%= Html.Encode(s("EMPLOYEE_NAME").ToString)%></td>
             <td><%= s("SCHEDULE_STATUS")%></td>
         </tr>
         <% Next%>

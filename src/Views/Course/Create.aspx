@@ -22,7 +22,7 @@
 <tr><td>Session</td><td><select name="SESSION_ID"><%= Options(ViewData("tablesession"), "SESSION_ID", "SESSION_CODE", vc.ParseDrToControl("course", "SESSION_ID")) %></select></td></tr>
 <tr><td>Site</td><td><select name="SITE_ID"><option value="NULL">(aucun)</option><%= Options(ViewData("tablesite"), "SITE_ID", "SITE_CODE", vc.ParseDrToControl("course", "SITE_ID")) %></select></td></tr>
 <tr><td>Zone</td><td><select name="ZONE_ID"><option value="NULL">(aucune)</option><%= Options(ViewData("tablezone"), "ZONE_ID", "ZONE_CODE", vc.ParseDrToControl("course", "ZONE_ID")) %></select></td></tr>
-<tr><td>Lieu</td><td><select name="VENUE_ID"><option value="NULL">(aucun)</option><%= Options(ViewData("tablevenue"), "VENUE_ID", "VENUE_CODE", vc.ParseDrToControl("course", "VENUE_ID")) %></select></td></tr>
+<tr><td>Lieu</td><td><select name="VENUE_ID"><%= Options(ViewData("tablevenue"), "VENUE_ID", "VENUE_CODE", vc.ParseDrToControl("course", "VENUE_ID")) %></select></td></tr>
 <tr><td>Professeur</td><td><select name="EMPLOYEE_ID"><option value="NULL">(aucun)</option>
 <% For Each t As System.Data.DataRow In CType(ViewData("tableemployee"), System.Data.DataTable).Rows%>
 <option value="<%= t("CLIENT_ID") %>"<% If t("CLIENT_ID").ToString() = vc.ParseDrToControl("course", "EMPLOYEE_ID") Then%> selected="selected"<% End If%>><%= Html.Encode(t("CLIENT_FIRST_NAME").ToString() & " " & t("CLIENT_LAST_NAME").ToString())%></option>

@@ -15,7 +15,7 @@
 <tr><td>Code</td><td><input type="text" name="ITEM_CODE" value="<%= h.ParseDrToControl("item", "ITEM_CODE") %>" /></td></tr>
 <tr><td>Description</td><td><textarea name="ITEM_DESCRIPTION"><%= h.ParseDrToControl("item", "ITEM_DESCRIPTION") %></textarea></td></tr>
 <tr><td>Prix</td><td><input type="text" name="ITEM_PRICE" value="<%= h.ParseDrToControl("item", "ITEM_PRICE") %>" /></td></tr>
-<tr><td>Actif</td><td><input type="checkbox" name="ITEM_ACTIVE"<%= h.ParseDrToControl("item", "ITEM_ACTIVE", 2) %> /></td></tr>
+<tr><td>Actif</td><td><input type="checkbox" name="ITEM_ACTIVE"<%= h.ParseDrToControl("item", "ITEM_ACTIVE", 2) %> /><input type="hidden" name="ITEM_ACTIVE" value="off" /></td></tr>
 <tr><td>Compte</td><td><select name="ACCOUNTING_ID"><option value=""></option>
 <% For Each r As System.Data.DataRow In CType(ViewData("tableaccounting"), System.Data.DataTable).Rows%>
 <option value="<%= r("ACCOUNTING_ID") %>"<%= IIf(h.ParseDrToControl("item", "ACCOUNTING_ID") = r("ACCOUNTING_ID").ToString(), " selected=""selected""", "") %>><%= Html.Encode(r("ACCOUNTING_CODE"))%> <%= Html.Encode(r("ACCOUNTING_DESCRIPTION"))%></option>
@@ -29,7 +29,7 @@
 <option value="<%= r("SESSION_ID") %>"<%= IIf(h.ParseDrToControl("item", "SESSION_ID") = r("SESSION_ID").ToString(), " selected=""selected""", "") %>><%= Html.Encode(r("SESSION_CODE"))%></option>
 <% Next%>
 </select></td></tr>
-<tr><td>Multiple</td><td><input type="checkbox" name="ITEM_MULTI"<%= h.ParseDrToControl("item", "ITEM_MULTI", 2) %> /></td></tr>
+<tr><td>Multiple</td><td><input type="checkbox" name="ITEM_MULTI"<%= h.ParseDrToControl("item", "ITEM_MULTI", 2) %> /><input type="hidden" name="ITEM_MULTI" value="off" /></td></tr>
 <tr><td>Début de la vente (aaaa-mm-jj)</td><td><input type="text" name="ITEM_SALE_START" value="<%= h.ParseDrToControl("item", "ITEM_SALE_START") %>" /></td></tr>
 <tr><td>Fin de la vente (aaaa-mm-jj)</td><td><input type="text" name="ITEM_SALE_END" value="<%= h.ParseDrToControl("item", "ITEM_SALE_END") %>" /></td></tr>
 <tr><td>Numéro du cours</td><td><input type="text" name="COURSE_ID" value="<%= h.ParseDrToControl("item", "COURSE_ID") %>" /></td></tr>

@@ -101,7 +101,7 @@ Code : <input type="text" name="COURSE_CODE" /> Description : <input type="text"
 <tr>
 <td><%= Html.Encode(s("SCHEDULE_START"))%></td>
 <td><%= Html.Encode(s("SCHEDULE_END"))%></td>
-<td><%= Html.Encode(s("COURSE_NAME"))%></td>
+<td><%= Html.Encode(s("COURSE_CODE"))%></td>
 <td><%= Html.ActionLink("Annuler", "CancelSchedule", "Schedule", New With {.Schedule_id = s("SCHEDULE_ID"), .status_id = CInt(CoursE.MvcApplication.ScheduleClientStatus.CancelledManual)}, Nothing)%></td>
 </tr>
 <% Next%>
