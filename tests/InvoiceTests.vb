@@ -38,16 +38,17 @@ Friend Module Billing
         Return Regex.Match(page, "class=""" & name & """>([^<]*)<").Groups(1).Value
     End Function
 
+    ''' <summary>Records a payment on the invoice through Invoice/AddTransactions.</summary>
+    Function Pay(s As Site, invoice As String, method As String, amount As String, Optional point As String = "0") As String
+        Return s.Post("Invoice/AddTransactions", "id", invoice, "transaction", method, "amount", amount, "point", point)
+    End Function
+
     Function Transactions(page As String) As String
         Return page.Substring(page.IndexOf("<h3>Transactions</h3>"), page.IndexOf("<h3>Ajouter un paiement</h3>") - page.IndexOf("<h3>Transactions</h3>"))
     End Function
 End Module
 
 Public Class InvoiceTests
-    Private Shared Function Pay(s As Site, invoice As String, method As String, amount As String, Optional point As String = "0") As String
-        Return s.Post("Invoice/AddTransactions", "id", invoice, "transaction", method, "amount", amount, "point", point)
-    End Function
-
     <Fact>
     Public Sub CheckoutOfItemsPriced100And50MakesATaxedNumberedInvoiceAndTheInscriptions()
         Dim s = Site.Admin()
