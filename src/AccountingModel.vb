@@ -38,23 +38,24 @@ Public Class AccountingModel
         Dim Result As Integer
         Ta.Connection = _con
 
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
                 Result = Ta.Update(dr)
                 Result = dr.SITE_ID
 
             Else
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 ' LoadDataRow with False copies the values into this empty table as an Added row,
                 ' so Update always issues an INSERT here.
                 dt.LoadDataRow(dr.ItemArray, False)
                 Result = Ta.Update(dt)
                 ' Charge Id auto increment from database to table if insert
                 Dim mcmd As New MySqlCommand("SELECT last_insert_id()", _con)
-                ' The adapter may have closed the connection after Update. last_insert_id() is
-                ' kept per connection, so it must run on _con, where the insert happened.
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
+                ' Opened before Update, so the adapter leaves it open. last_insert_id() is kept
+                ' per connection, so it must run on _con, where the insert happened.
 
                 Result = mcmd.ExecuteScalar()
             End If
@@ -65,6 +66,8 @@ Public Class AccountingModel
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 #Region "Invoice"
@@ -97,19 +100,20 @@ Public Class AccountingModel
         Dim Result As Integer
         Ta.Connection = _con
 
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
                 Result = Ta.Update(dr)
                 Result = dr.INVOICE_ID
 
             Else
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 dt.LoadDataRow(dr.ItemArray, False)
                 Result = Ta.Update(dt)
                 ' Charge Id auto increment from database to table if insert
                 Dim mcmd As New MySqlCommand("SELECT last_insert_id()", _con)
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 Result = mcmd.ExecuteScalar()
             End If
@@ -120,6 +124,8 @@ Public Class AccountingModel
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 #End Region
@@ -162,6 +168,7 @@ Public Class AccountingModel
         Dim Ta As New coursedataTableAdapters.transactionTableAdapter
         Dim Result As Integer
         Ta.Connection = _con
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
                 ' Set before Update so the new date is written with the row.
@@ -179,13 +186,13 @@ Public Class AccountingModel
 
 
             Else
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 dt.LoadDataRow(dr.ItemArray, False)
                 Result = Ta.Update(dt)
                 ' Charge Id auto increment from database to table if insert
                 Dim mcmd As New MySqlCommand("SELECT last_insert_id()", _con)
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 Result = mcmd.ExecuteScalar()
             End If
@@ -202,6 +209,8 @@ Public Class AccountingModel
         Catch ex As Exception
             LogError(BaseController.ErrorLogLevel.Error, "AddTransaction", ex.Message, ex.StackTrace)
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 #End Region
@@ -209,7 +218,7 @@ Public Class AccountingModel
 #Region "ACCOUNTING"
     ''' <summary>
     ''' Recomputes one invoice from its transactions and saves it; returns 1. Point and DiscountCash
-    ''' amounts lower the taxed base, and all other methods count as payment. Canceled transactions
+    ''' amounts lower the taxed base and the total, and all other methods count as payment. Canceled transactions
     ''' are skipped, except that TransCancelled, when it is a point or cash-discount one, forces the
     ''' taxes to be recomputed even if no discount remains. An unknown Invoice_Id leaves dr as
     ''' Nothing, so the method always throws, logs and rethrows.
@@ -246,11 +255,11 @@ Public Class AccountingModel
             If CancelledTotal <> 0 Or CancelItem Then
                 dr.INVOICE_LAST_MODIFICATION_DATE = Now()
                 ' Rates are 5% and 9.975% on the subtotal less discounts. Example: subtotal 100
-                ' with 20 in discounts gives 4.00 and 7.98, and a total of 100 + 4.00 + 7.98 =
-                ' 111.98.
+                ' with 20 in discounts gives 4.00 and 7.98, and a total of 80 + 4.00 + 7.98 =
+                ' 91.98.
                 dr.INVOICE_TAX_1 = (dr.INVOICE_SUBTOTAL - CancelledTotal) * 0.05
                 dr.INVOICE_TAX_2 = (dr.INVOICE_SUBTOTAL - CancelledTotal) * 0.09975
-                dr.INVOICE_TOTAL = Math.Round(dr.INVOICE_SUBTOTAL + dr.INVOICE_TAX_1 + dr.INVOICE_TAX_2, 2, MidpointRounding.AwayFromZero)
+                dr.INVOICE_TOTAL = Math.Round(dr.INVOICE_SUBTOTAL - CancelledTotal + dr.INVOICE_TAX_1 + dr.INVOICE_TAX_2, 2, MidpointRounding.AwayFromZero)
             End If
 
 
@@ -294,19 +303,20 @@ Public Class AccountingModel
         Dim Result As Integer
         Ta.Connection = _con
 
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
                 Result = Ta.Update(dr)
                 Result = dr.ACCOUNTING_ID
 
             Else
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 dt.LoadDataRow(dr.ItemArray, False)
                 Result = Ta.Update(dt)
                 ' Charge Id auto increment from database to table if insert
                 Dim mcmd As New MySqlCommand("SELECT last_insert_id()", _con)
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 Result = mcmd.ExecuteScalar()
             End If
@@ -317,6 +327,8 @@ Public Class AccountingModel
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 #End Region
@@ -474,6 +486,8 @@ Public Class AccountingModel
             LogError(BaseController.ErrorLogLevel.Error, "ProcessInscription", ex.Message, ex.StackTrace)
             myTrans.Rollback()
             Return -1
+        Finally
+            _con.Close()
         End Try
     End Function
 

@@ -110,6 +110,7 @@ Partial Public Class ClientModel
         _adapter = New coursedataTableAdapters.clientTableAdapter
 
         _adapter.Connection = _con
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
 
             Dim rowaffected As Integer
@@ -117,15 +118,15 @@ Partial Public Class ClientModel
                 rowaffected = CInt(_adapter.Update(CType(dr, DataRow)))
                 rowaffected = dr.CLIENT_ID
             Else
+                If _con.State = System.Data.ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 _table.LoadDataRow(dr.ItemArray, False)
                 rowaffected = CInt(_adapter.Update(_table))
 
 
                 Dim _command As MySqlCommand = New MySqlCommand("SELECT last_insert_id()", _con)
 
-                If _con.State = System.Data.ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 rowaffected = CInt(_command.ExecuteScalar)
 
@@ -141,6 +142,8 @@ Partial Public Class ClientModel
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
 
     End Function
@@ -198,21 +201,22 @@ Partial Public Class ClientModel
         _adapter = New coursedataTableAdapters.l_course_clientTableAdapter
 
         _adapter.Connection = _con
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             Dim rowaffected As Integer
 
             If dr.RowState = DataRowState.Modified Then
                 rowaffected = CInt(_adapter.Update(CType(dr, DataRow)))
             Else
+                If _con.State = System.Data.ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 _table.LoadDataRow(dr.ItemArray, False)
                 rowaffected = CInt(_adapter.Update(_table))
 
 
                 Dim _command As MySqlCommand = New MySqlCommand("SELECT last_insert_id()", _con)
 
-                If _con.State = System.Data.ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 rowaffected = CInt(_command.ExecuteScalar)
 
@@ -224,6 +228,8 @@ Partial Public Class ClientModel
             Throw ex
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
 
     End Function
@@ -251,7 +257,7 @@ Partial Public Class ClientModel
 
             'Second add the element delete from the string
             For i As Integer = 0 To pieces.GetLength(0) - 1
-                If pieces(i) <> "null" Then
+                If pieces(i) <> "null" AndAlso pieces(i) <> "" Then
                     Dim _drclientcourse As coursedata.l_course_clientRow
                     _drclientcourse = _course_client.Newl_course_clientRow
                     _drclientcourse.COURSE_ID = Course_ID

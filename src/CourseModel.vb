@@ -272,6 +272,8 @@ Public Class CourseModel
             mTA.Rollback()
             LogError(5, "AddCourse", ex.Message, ex.StackTrace)
             Throw ex
+        Finally
+            _con.Close()
         End Try
 
     End Function
@@ -306,18 +308,19 @@ Public Class CourseModel
         Dim lastId As Integer
         mAdh.Connection = _con
 
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
 
             If (dr.RowState = DataRowState.Modified) Then
                 lastId = mAdh.Update(dr)
                 lastId = dr.SCHEDULE_ID
             Else
-                mTable.LoadDataRow(dr.ItemArray, False)
-                lastId = mAdh.Update(mTable)
-                Dim lastIdCmd As New MySqlCommand("SELECT last_insert_id()", _con)
                 If _con.State = ConnectionState.Closed Then
                     _con.Open()
                 End If
+                mTable.LoadDataRow(dr.ItemArray, False)
+                lastId = mAdh.Update(mTable)
+                Dim lastIdCmd As New MySqlCommand("SELECT last_insert_id()", _con)
                 lastId = lastIdCmd.ExecuteScalar
             End If
 
@@ -330,6 +333,8 @@ Public Class CourseModel
         Catch ex As Exception
             LogError(5, "AddSchedule", ex.Message, ex.StackTrace)
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
 
     End Function

@@ -51,6 +51,7 @@ Public Class ItemModel
         Dim dt As New coursedata.itemDataTable
         Dim ta As New coursedataTableAdapters.itemTableAdapter
         ta.Connection = _con
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
 
@@ -71,6 +72,9 @@ Public Class ItemModel
 
             Else 'new row
 
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 ' LoadDataRow with False copies the values into a fresh table as an Added row, so
                 ' Update issues an INSERT.
                 dt.LoadDataRow(dr.ItemArray, False)
@@ -81,11 +85,8 @@ Public Class ItemModel
                 ' insert.
                 Dim sql As New MySql.Data.MySqlClient.MySqlCommand("SELECT last_insert_id()", _con)
 
-                ' The adapter may have closed the connection after Update, so reopen it before the
+                ' The connection was opened before Update, so the adapter left it open for the
                 ' scalar query.
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
                 AddItem = sql.ExecuteScalar()
 
             End If
@@ -95,6 +96,8 @@ Public Class ItemModel
         Catch ex As Exception
             LogError(5, "AddItem", ex.Message, ex.StackTrace)
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 
@@ -273,19 +276,20 @@ Public Class ItemModel
         Dim dt As New coursedata.l_item_clientDataTable
         Dim ta As New coursedataTableAdapters.l_item_clientTableAdapter
         ta.Connection = _con
+        Dim wasClosed As Boolean = _con.State = ConnectionState.Closed
         Try
             If dr.RowState = DataRowState.Modified Then
                 AddL_Item_Client = ta.Update(dr)
                 AddL_Item_Client = dr.ITEM_CLIENT_ID
             Else 'new row
+                If _con.State = ConnectionState.Closed Then
+                    _con.Open()
+                End If
                 dt.LoadDataRow(dr.ItemArray, False)
                 AddL_Item_Client = ta.Update(dt)
 
                 Dim sql As New MySql.Data.MySqlClient.MySqlCommand("SELECT last_insert_id()", _con)
 
-                If _con.State = ConnectionState.Closed Then
-                    _con.Open()
-                End If
 
                 AddL_Item_Client = sql.ExecuteScalar()
             End If
@@ -293,6 +297,8 @@ Public Class ItemModel
             Throw ex
         Catch ex As Exception
             Throw ex
+        Finally
+            If wasClosed Then _con.Close()
         End Try
     End Function
 

@@ -135,14 +135,14 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub PointsAndDiscountTransactionsLowerTheTaxedBase()
+    Public Sub PointsAndDiscountTransactionsLowerTheTaxedBaseAndTheTotal()
         Dim s = Site.Admin()
         Dim id = NewInvoice(s, "150")
         Dim page = Pay(s, id, "6", "50", "500")
         Assert.Contains("500 Points", Transactions(page))
         Assert.Equal("5.00 $", Cell(page, "tax1"))
         Assert.Equal("9.98 $", Cell(page, "tax2"))
-        Assert.Equal("164.98 $", Cell(page, "total"))
+        Assert.Equal("114.98 $", Cell(page, "total"))
         Assert.Equal("Non payée", Cell(page, "status"))
         s.GetPage("Accounting/CreateTransaction")
         s.Post("Accounting/CreateTransaction", "INVOICE_ID", id, "TRANSACTION_DATE", DateTime.Now.ToString("yyyy-MM-dd HH:mm"),
@@ -150,8 +150,8 @@ Public Class InvoiceTests
         page = s.GetPage("Invoice/Details/" & id)
         Assert.Equal("2.50 $", Cell(page, "tax1"))
         Assert.Equal("4.99 $", Cell(page, "tax2"))
-        Assert.Equal("157.49 $", Cell(page, "total"))
-        Assert.Equal("Payée", Cell(Pay(s, id, "4", "157.49"), "status"))
+        Assert.Equal("57.49 $", Cell(page, "total"))
+        Assert.Equal("Payée", Cell(Pay(s, id, "4", "57.49"), "status"))
     End Sub
 
     <Fact>
