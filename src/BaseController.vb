@@ -128,7 +128,11 @@ Namespace CoursE
                                     dr(dt.Columns(colcount).ColumnName) = False
                                 End If
                             Case GetType(DateTime)
-                                dr(dt.Columns(colcount).ColumnName) = DateTime.Parse(collection.Item(dt.Columns(colcount).ColumnName))
+                                Try
+                                    dr(dt.Columns(colcount).ColumnName) = DateTime.Parse(collection.Item(dt.Columns(colcount).ColumnName))
+                                Catch myex As FormatException
+                                    dr.SetColumnError(colcount, "La colonne n'autorise pas cette valeur")
+                                End Try
                             Case Else
 
                                 If collection.Item(dt.Columns(colcount).ColumnName) = "NULL" Then
@@ -141,6 +145,7 @@ Namespace CoursE
                                     Catch constraintEx As ConstraintException
                                         dr.SetColumnError(colcount, "La colonne n'autorise pas les valeurs identiques")
                                     Catch myex As Exception
+                                        dr.SetColumnError(colcount, "La colonne n'autorise pas cette valeur")
                                     End Try
                                 End If
 
@@ -457,6 +462,7 @@ Namespace CoursE
 
                 sendclient.Send(eMail)
             Catch ex1 As SmtpException
+                Return 0
             Catch ex As Exception
             End Try
             Return 1
@@ -482,7 +488,7 @@ Namespace CoursE
                 client.Send(eMail)
 
             Catch ex As Exception
-
+                Return 0
             End Try
             Return 1
         End Function
@@ -584,6 +590,8 @@ Namespace CoursE
                                 inValues(temp2) = "'" & inValues(temp2).Trim.Replace("'", "''") & "'"
                             Next
                             GetQuery &= " IN (" & String.Join(",", inValues) & ") "
+                        Case SearchFilterElement.enumElementType.NotEqualValue
+                            GetQuery &= " <> '" & searchf.FilterValue.Replace("'", "''") & "' "
                         Case SearchFilterElement.enumElementType.LikeText
                             GetQuery &= " LIKE '%" & searchf.FilterValue.Replace("'", "''") & "%' "
                         Case SearchFilterElement.enumElementType.LikeMultipleValue
@@ -596,6 +604,7 @@ Namespace CoursE
                                     str = " AND " & searchf.FieldName & " LIKE "
                                 End If
                             Next
+                            If str = " LIKE " Then GetQuery &= " LIKE '%' "
                         Case SearchFilterElement.enumElementType.SmallerValue
                             GetQuery &= " > '" & searchf.FilterValue.Replace("'", "''") & "' "
                         Case SearchFilterElement.enumElementType.BiggerValue

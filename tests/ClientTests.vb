@@ -70,15 +70,19 @@ Public Class ClientTests
     End Sub
 
     <Fact>
-    Public Sub ClientWithEmptyRequiredFieldIsRefusedWithFieldNamed()
+    Public Sub ClientWithEmptyRequiredFieldOrInvalidValueIsRefusedWithFieldNamed()
         Dim admin As Site = Site.Admin()
-        Dim user As String = Site.Unique("nolast")
-        Dim page As String = admin.Post("Client/Create", "CLIENT_FIRST_NAME", user, "CLIENT_LAST_NAME", "", "CLIENT_USER_NAME", user,
-                                        "CLIENT_USER_PASSWORD", "pw", "CLIENT_TYPE", "1")
-        Assert.Contains("Certains champs obligatoires", page)
-        Assert.Contains("<li class=""error_column"">CLIENT_LAST_NAME</li>", page)
-        Assert.Contains("value=""" & user & """", page)
-        Assert.DoesNotContain(user, admin.Post("Client/SetClientFilter", "CLIENT_USER_NAME", user))
+        For Each bad As String() In {({"CLIENT_LAST_NAME", ""}), ({"CLIENT_LAST_NAME", "Essai", "CLIENT_POINT", "abc"}),
+                                     ({"CLIENT_LAST_NAME", "Essai", "CLIENT_BIRTHDAY", "pas une date"})}
+            Dim user As String = Site.Unique("nolast")
+            admin.GetPage("Client/Create")
+            Dim page As String = admin.Post("Client/Create", {"CLIENT_FIRST_NAME", user, "CLIENT_USER_NAME", user,
+                                            "CLIENT_USER_PASSWORD", "pw", "CLIENT_TYPE", "1"}.Concat(bad).ToArray())
+            Assert.Contains("Certains champs obligatoires", page)
+            Assert.Contains("<li class=""error_column"">" & bad(bad.Length - 2) & "</li>", page)
+            Assert.Contains("value=""" & user & """", page)
+            Assert.DoesNotContain(user, admin.Post("Client/SetClientFilter", "CLIENT_USER_NAME", user))
+        Next
     End Sub
 
     <Theory>

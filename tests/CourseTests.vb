@@ -96,13 +96,19 @@ Public Class CourseTests
     End Sub
 
     <Fact>
-    Public Sub ItemCourseWithoutItsPriceSavesNothing()
+    Public Sub ItemCourseWithoutItsPriceOrSentByAClientSavesNothing()
         Dim admin As Site = Site.Admin()
         Dim cats As String() = Nothing
+        Dim refs As List(Of String) = References(admin, cats)
         Dim code As String = Site.Unique("nop")
-        Dim page As String = PostCourse(admin, References(admin, cats), code, AsItem(""))
+        Dim page As String = PostCourse(admin, refs, code, AsItem(""))
         Assert.Contains("Nouveau cours", page)
         Assert.DoesNotContain("<td>" & code & "</td>", admin.GetPage("Course/Index"))
+
+        Dim user As String = ClientTests.CreateClient(admin, 1)
+        Dim byClient As String = Site.Unique("ncl")
+        PostCourse(Site.SignedIn(user, "pw" & user), refs, byClient)
+        Assert.DoesNotContain("<td>" & byClient & "</td>", admin.GetPage("Course/Index"))
     End Sub
 
     <Fact>

@@ -40,7 +40,7 @@ Public Class ScaffoldTests
         Assert.Contains(names(1) & "@mail.example", mails(0))
         Assert.Contains("Information=20concernant=20un=20cours", mails(0))
 
-        Assert.Equal("1", s.GetPage("Client/CreateCourseMail?Subject=x&Message=y&COURSE_ID=" & emptyId))
+        Assert.Equal("0", s.GetPage("Client/CreateCourseMail?Subject=x&Message=y&COURSE_ID=" & emptyId))
         Threading.Thread.Sleep(1000)
         Assert.Empty(Regex.Split(Site.MailText(), "-+ MESSAGE FOLLOWS -+").Where(Function(m) m.Contains(empty)))
     End Sub

@@ -25,6 +25,7 @@ Public Class ScheduleTests
         Dim last = Site.Unique("N"), client = NewClient(s, last)
 
         Assert.Contains("Jeanne " & last & " (n° " & client & ")", s.Post("Schedule/SelectClient", "Client", client))
+        Assert.DoesNotContain("Jeanne " & last, New Site().Post("Schedule/SelectClient", "Client", client))
         Assert.Contains(plain, Cart(s.GetPage("Item/ItemSelect/" & plainId)))
         Assert.Contains("Choix des cours", s.GetPage("Item/ItemSelect/" & passId))
         Assert.DoesNotContain("Choix des cours", s.GetPage("Item/CancelItem"))
@@ -45,6 +46,11 @@ Public Class ScheduleTests
         Assert.Contains("T.V.Q: 2.99 $", cartText)
         Assert.Contains("Total : 34.49 $", cartText)
         Assert.Contains("Invoice/Create", cartText)
+
+        ' the course form sent with no course ticked, then sent again, keeps the cart
+        s.GetPage("Item/ItemSelect/" & passId)
+        Assert.Contains(plain, Cart(s.Post("Schedule/SetCart")))
+        Assert.Contains(plain, Cart(s.Post("Schedule/SetCart", "Course_id_select", id1)))
     End Sub
 
     <Fact>

@@ -169,6 +169,9 @@ Public Class CourseController
 
     <HttpPost()>
     Function Create(ByVal collection As FormCollection) As ActionResult
+        Dim accessCollection As New Collection
+        accessCollection.Add(ClientType.User)
+        If RefuseAccess(accessCollection) Then Return RedirectToAction("Index", "Login")
 
         Dim l_course_categoryTable As New coursedata.l_course_categoryDataTable()
         ViewData.Add("rowcategoryselected", l_course_categoryTable)

@@ -76,7 +76,7 @@ Partial Public Class InvoiceController
 
             Dim mycart As ShoppingCart = CType(Session("ShoppingCart"), ShoppingCart)
             If IsNothing(mycart.CLIENT_INFO) Then
-                ViewData.Add("Message", "Aucun client identifié pour le panier")
+                TempData.Add("Message", "Aucun client identifié pour le panier")
                 Return RedirectToAction("Index", "Schedule")
             End If
 

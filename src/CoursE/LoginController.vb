@@ -68,7 +68,7 @@ Namespace CoursE.CoursE
 				Case MvcApplication.ClientType.Admin
 					Return Me.RedirectToAction("Welcome_admin", "Client")
 				Case Else
-					Return RedirectToAction("../Client/Details/" & user.CLIENT_ID)
+					Return RedirectToAction("Details", "Client", New With {.id = user.CLIENT_ID})
 			End Select
 		End Function
 

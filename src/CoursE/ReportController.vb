@@ -37,6 +37,7 @@ Namespace CoursE.CoursE
 			If MyBase.RefuseAccess(Nothing) Then
 				Return Me.RedirectToAction("Index", "Login")
 			End If
+			If Not IsDate(Collection.Item("dayd")) Then Return ListTransactions()
 			Dim mymodel As New AccountingModel
 			Dim mytable As coursedata.transactionDataTable = mymodel.GettransactionByDate(CDate(Collection.Item("dayd")).Date)
 			ViewData.Add("transactiontable", mytable)

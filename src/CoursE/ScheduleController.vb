@@ -37,17 +37,18 @@ Partial Public Class ScheduleController
 
     <HttpPostAttribute()>
     Function SetCart(collection As FormCollection) As ActionResult
+        If IsNothing(Session("itemselected")) Then Return RedirectToAction("Index", "Schedule")
         Dim cart As New ShoppingCart
         If Not IsNothing(Session("ShoppingCart")) Then
             cart = Session("ShoppingCart")
             Session.Remove("ShoppingCart")
         End If
         Dim id As Long = CType(Session("itemselected"), coursedata.itemRow).ITEM_ID
-        Dim CoursesIdString As String = collection.GetValue("Course_id_select").AttemptedValue()
+        Dim CoursesIdString As String = "" & collection("Course_id_select")
         Dim courseid() As String = CoursesIdString.Split(",")
         cart.AddItem(id)
         For i As Integer = 0 To courseid.Length - 1 Step 1
-            cart.AddCourse(cart.ITEM_LIST.Count - 1, CType(courseid(i), Long))
+            If courseid(i) <> "" Then cart.AddCourse(cart.ITEM_LIST.Count - 1, CType(courseid(i), Long))
         Next
         Session.Add("ShoppingCart", cart)
         Session.Remove("itemselected")
@@ -83,6 +84,9 @@ Partial Public Class ScheduleController
 
     <HttpPostAttribute()>
     Function SelectClient(Collection As FormCollection) As ActionResult
+        Dim accessCollection As New Collection
+        accessCollection.Add(ClientType.User)
+        If RefuseAccess(accessCollection) Then Return RedirectToAction("Index", "Login")
         Dim cart As New ShoppingCart
         If Not IsNothing(Session("ShoppingCart")) Then
             cart = Session("ShoppingCart")
