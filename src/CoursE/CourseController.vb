@@ -328,7 +328,8 @@ Public Class CourseController
             TempData.Add("Message", "La création de votre compte a été complétée avec succès")
             Return RedirectToAction("Index")
 
-        Catch
+        Catch ex As Exception
+            ViewData.Add("Message", "La création n'a pas pu être enregistrée : " & ex.Message)
             ViewData.Add("PageName", collection("screen_type"))
             Return View(collection)
         End Try
