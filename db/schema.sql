@@ -109,8 +109,8 @@ CREATE TABLE IF NOT EXISTS `category` (
     KEY `IX_category_SITE_ID` (`SITE_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- course_code has no DataTable class yet: columns from course_codeRow
--- (coursedata.12.Designer.vb, all five non-nullable) and the parameter types
+-- course_code: columns from course_codeRow
+-- (coursedata.SiteTableAndCourseCodeToClientRows.Designer.vb, all five non-nullable) and the parameter types
 -- of course_codeTableAdapter (UInt64 key, VarChar, Text, UByte, Timestamp).
 CREATE TABLE IF NOT EXISTS `course_code` (
     `COURSE_CODE_ID`                     BIGINT UNSIGNED  NOT NULL AUTO_INCREMENT,
@@ -121,7 +121,7 @@ CREATE TABLE IF NOT EXISTS `course_code` (
     PRIMARY KEY (`COURSE_CODE_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- ACCOUNTING's DataTable has no InitClass yet: columns from its field list,
+-- ACCOUNTING: columns from its DataTable's field list,
 -- types from ACCOUNTINGTableAdapter (VarChar, Text, Timestamp, Byte = bool).
 CREATE TABLE IF NOT EXISTS `ACCOUNTING` (
     `ACCOUNTING_ID`                     BIGINT       NOT NULL AUTO_INCREMENT,
@@ -274,7 +274,7 @@ CREATE TABLE IF NOT EXISTS `item` (
     KEY `IX_item_SITE_ID` (`SITE_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- l_item_zone has no DataTable class yet: columns (lower case, as the adapter
+-- l_item_zone: columns (lower case, as the adapter
 -- writes them) and types from l_item_zoneTableAdapter (UInt64 key, Int64 links).
 CREATE TABLE IF NOT EXISTS `l_item_zone` (
     `item_zone_id` BIGINT UNSIGNED NOT NULL AUTO_INCREMENT,
@@ -325,7 +325,7 @@ CREATE TABLE IF NOT EXISTS `l_item_client` (
     KEY `IX_l_item_client_INVOICE_ID` (`INVOICE_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- l_course_client has no DataTable class yet: columns from the relations
+-- l_course_client: columns from the relations
 -- (FK_l_course_client_client/_course/_item_client), FindByCOURSE_CLIENT_ID
 -- (ClientModel) and AccountingModel.ProcessInscription. ClientModel's
 -- Updatel_course_client sets only COURSE_ID and CLIENT_ID, so the other
