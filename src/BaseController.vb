@@ -890,7 +890,7 @@ Namespace CoursE
             Sub New()
 
             End Sub
-            Sub AddCourseFilter(ByVal Session As System.Web.HttpSessionStateBase, ByVal Ojbect As Object, ByVal Key As String)
+            Sub AddCourseFilter(ByVal Session As System.Web.HttpSessionStateBase, ByVal Value As Object, ByVal Key As String)
 
             End Sub
         End Class

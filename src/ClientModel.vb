@@ -24,8 +24,8 @@ Partial Public Class ClientModel
                 Dim foundClient As coursedata.clientRow() = _table.Select("CLIENT_TYPE = " & Type)
 
                 Dim Newtable As New coursedata.clientDataTable
-                For Each roweighted In foundClient
-                    Newtable.ImportRow(roweighted)
+                For Each row In foundClient
+                    Newtable.ImportRow(row)
                 Next
 
                 _table = Newtable.Copy
@@ -37,8 +37,8 @@ Partial Public Class ClientModel
                 Dim foundClient As coursedata.clientRow() = _table.Select("CLIENT_TYPE <> " & TypeNot)
 
                 Dim Newtable As New coursedata.clientDataTable
-                For Each roweighted In foundClient
-                    Newtable.ImportRow(roweighted)
+                For Each row In foundClient
+                    Newtable.ImportRow(row)
                 Next
 
                 _table = Newtable.Copy

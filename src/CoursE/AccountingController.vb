@@ -240,15 +240,15 @@ Namespace CoursE.CoursE
         End Function
 
         Overrides Function AddRow(ByVal dr As DataRow) As Integer
-            Dim AccoundModel As New AccountingModel
+            Dim AccountingModel As New AccountingModel
 
             Select Case dr.Table.TableName.ToLower
                 Case Is = "accounting"
-                    Return AccoundModel.AddAccounting(dr)
+                    Return AccountingModel.AddAccounting(dr)
                 Case Is = "site"
-                    Return AccoundModel.AddSite(dr)
+                    Return AccountingModel.AddSite(dr)
                 Case Is = "transaction"
-                    Return AccoundModel.Addtransaction(dr)
+                    Return AccountingModel.Addtransaction(dr)
             End Select
         End Function
     End Class

@@ -181,15 +181,15 @@ Public Class CourseController
 
         Session.Remove("iteminfo")
         
-        Dim infoite As New Collection
+        Dim iteminfo As New Collection
         Dim indexInfo As Integer = 0
         While indexInfo <= collection.Count - 1
             If collection.Keys(indexInfo).StartsWith("iteminfo_") Then
-                infoite.Add(collection.Item(indexInfo), collection.Keys(indexInfo).Remove(0, "iteminfo_".Length))
+                iteminfo.Add(collection.Item(indexInfo), collection.Keys(indexInfo).Remove(0, "iteminfo_".Length))
             End If
             indexInfo += 1
         End While
-        Session.Add("iteminfo", infoite)
+        Session.Add("iteminfo", iteminfo)
         Return CreateBase(collection, dataTable)
     End Function
 
@@ -270,8 +270,8 @@ Public Class CourseController
         Dim sessionTable As New coursedata.sessionDataTable
         Dim zoneTable As New coursedata.zoneDataTable
         Dim venueTable As New coursedata.venueDataTable
-        Dim test_string As String = collection("screen_type")
-        Select Case test_string
+        Dim screenType As String = collection("screen_type")
+        Select Case screenType
             Case "Session"
                 dataTable = sessionTable
             Case "Zone"

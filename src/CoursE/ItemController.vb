@@ -84,7 +84,7 @@ Namespace CoursE.CoursE
 		End Function
 
 		<HttpPost()> _
-		Function ItemSale(colletion As FormCollection) As ActionResult
+		Function ItemSale(collection As FormCollection) As ActionResult
 			Dim mymodel As New ItemModel
 
 			ViewData.Add("tableItem", mymodel.GetItemInfo(-1))
