@@ -779,8 +779,6 @@ Namespace CoursE
                     Return 1
                 End If
 
-                Dim myindex As Integer
-                myindex = -1
                 CType(ITEM_LIST(id + 1), ShoppingItem).AddCourse(COURSE_ID)
                 Return 1
             End Function
@@ -789,8 +787,6 @@ Namespace CoursE
                     'already process, cannot be updated in any ways
                     Return 1
                 End If
-                Dim myindex As Integer
-                myindex = -1
                 CType(ITEM_LIST(id + 1), ShoppingItem).AddSeance(SCHEDULE_ID)
                 Return 1
             End Function

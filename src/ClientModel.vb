@@ -16,7 +16,6 @@ Partial Public Class ClientModel
         _adapter.Connection = _con
 
 
-        Dim _command As MySqlCommand = _adapter.Adapter.SelectCommand
         _table = _adapter.GetData()
 
         If Not IsNothing(Type) Then
@@ -115,14 +114,14 @@ Partial Public Class ClientModel
 
             Dim rowaffected As Integer
             If dr.RowState = DataRowState.Modified Then
-                rowaffected = CInt(_adapter.Update(CType(dr, DataRow)))
+                rowaffected = _adapter.Update(dr)
                 rowaffected = dr.CLIENT_ID
             Else
                 If _con.State = System.Data.ConnectionState.Closed Then
                     _con.Open()
                 End If
                 _table.LoadDataRow(dr.ItemArray, False)
-                rowaffected = CInt(_adapter.Update(_table))
+                rowaffected = _adapter.Update(_table)
 
 
                 Dim _command As MySqlCommand = New MySqlCommand("SELECT last_insert_id()", _con)
@@ -206,13 +205,13 @@ Partial Public Class ClientModel
             Dim rowaffected As Integer
 
             If dr.RowState = DataRowState.Modified Then
-                rowaffected = CInt(_adapter.Update(CType(dr, DataRow)))
+                rowaffected = _adapter.Update(dr)
             Else
                 If _con.State = System.Data.ConnectionState.Closed Then
                     _con.Open()
                 End If
                 _table.LoadDataRow(dr.ItemArray, False)
-                rowaffected = CInt(_adapter.Update(_table))
+                rowaffected = _adapter.Update(_table)
 
 
                 Dim _command As MySqlCommand = New MySqlCommand("SELECT last_insert_id()", _con)
@@ -337,10 +336,10 @@ Partial Public Class ClientModel
 
             Dim rowaffected As Integer
             If dr.RowState = DataRowState.Modified Then
-                rowaffected = CInt(_adapter.Update(CType(dr, DataRow)))
+                rowaffected = _adapter.Update(dr)
             Else
                 _table.LoadDataRow(dr.ItemArray, False)
-                rowaffected = CInt(_adapter.Update(_table))
+                rowaffected = _adapter.Update(_table)
             End If
 
             Return rowaffected

@@ -20,8 +20,7 @@ Public Class CourseModel
 
         Dim ta As New coursedataTableAdapters.scheduleTableAdapter
         ta.Connection = _con
-        Dim result = ta.GetDataByClientId(id, type)
-        dt = result
+        dt = ta.GetDataByClientId(id, type)
         Return dt
     End Function
 
@@ -661,9 +660,7 @@ Public Class CourseModel
     ''' inserted. Nothing deletes every link.
     ''' </summary>
     Public Function UpdateL_Course_Category(Course_ID As Integer, Category_ID As String) As Integer
-        Dim mTable As New coursedata.l_course_categoryDataTable
         Dim mAdh As New coursedataTableAdapters.l_course_categoryTableAdapter
-        Dim lastId As Integer
 
         Dim category As String() = Nothing
         If Not IsNothing(Category_ID) Then
@@ -707,8 +704,7 @@ Public Class CourseModel
 
             ' A single Update applies both the deletions and the insertions. It returns the number
             ' of rows affected, not an id.
-            lastId = mAdh.Update(oldCategory)
-            UpdateL_Course_Category = lastId
+            UpdateL_Course_Category = mAdh.Update(oldCategory)
 
         Catch ex As MySqlException
             LogError(5, "UpdateL_Course_Category", ex.Message, ex.StackTrace)

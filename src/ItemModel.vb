@@ -168,7 +168,6 @@ Public Class ItemModel
         Try
             Dim i As Integer
             Dim j As Integer
-            Dim k As Integer
 
 
             dt_orig = GetL_Item_ZoneByItemId(Item_ID)
@@ -215,8 +214,7 @@ Public Class ItemModel
 
             End If
                 ' One Update applies all deletes and inserts and returns the affected-row count.
-                k = ta.Update(dt_orig)
-                UpdateL_Item_Zone = k
+                UpdateL_Item_Zone = ta.Update(dt_orig)
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
             Throw ex

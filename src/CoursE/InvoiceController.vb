@@ -45,7 +45,6 @@ Partial Public Class InvoiceController
                 collection.Add("TRANSACTION_AMOUNT", amount)
 
         End Select
-        Dim values As New RouteValueDictionary
 
         Return AddTransaction(collection)
 

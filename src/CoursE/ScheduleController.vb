@@ -13,7 +13,6 @@ Partial Public Class ScheduleController
             Return RedirectToAction("Index", "Login")
         End If
         Dim courseModel As New CourseModel
-        Dim clientmodel As New ClientModel
         Dim DT As coursedata.scheduleDataTable = courseModel.GetscheduleByDate(Now.Date)
         ViewData.Add("scannerseance", DT)
         Return View()
@@ -192,7 +191,6 @@ Partial Public Class ScheduleController
         End If
         Dim courseModel As New CourseModel
         Dim clientmodel As New ClientModel
-        Dim u As coursedata.clientRow = Session("user_info")
         Dim DT As coursedata.courseDataTable = courseModel.GetCourseForSchedule
         DT.DefaultView.RowFilter = " COURSE_ACTIVE = 1 "
         If Not IsNothing(Session("CourseFilter")) Then
@@ -236,7 +234,6 @@ Partial Public Class ScheduleController
         End If
         Dim courseModel As New CourseModel
         Dim clientmodel As New ClientModel
-        Dim u As coursedata.clientRow = Session("user_info")
         Dim DT As coursedata.courseDataTable = courseModel.GetCourseForSchedule
         If Not IsNothing(Session("CourseFilter")) Then
             Dim filter As SearchFilter = Session("CourseFilter")
@@ -280,7 +277,6 @@ Partial Public Class ScheduleController
         End If
         Dim courseModel As New CourseModel
         Dim clientmodel As New ClientModel
-        Dim u As coursedata.clientRow = Session("user_info")
         Dim DT As coursedata.courseDataTable = courseModel.GetCourseForSchedule
         If Not IsNothing(Session("CourseFilter")) Then
             Dim filter As SearchFilter = Session("CourseFilter")
