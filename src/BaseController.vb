@@ -858,7 +858,7 @@ Namespace CoursE
                 CT.TRANSACTION_CREATION_DATE = Now
                 CT.TRANSACTION_DATE = Now
                 CT.TRANSACTION_PAYMENT_METHOD = Method
-                CT.TRANSACTION_PAYMENT_STATUS = 1
+                CT.TRANSACTION_PAYMENT_STATUS = MvcApplication.TransactionPaymentStatus.Accepted
 
 
                 Return 1

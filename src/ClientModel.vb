@@ -134,7 +134,7 @@ Partial Public Class ClientModel
 
             Return rowaffected
         Catch ex As MySqlException
-            If ex.Number = 1062 Then
+            If ex.Number = MySqlErrorCode.DuplicateKeyEntry Then
                 Return -3
             Else
                 Throw ex

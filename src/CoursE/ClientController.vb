@@ -242,7 +242,7 @@ Public Class ClientController
         End If
         Dim tbl As New coursedata.clientDataTable
         '*** mise des marqueur indiquant les éléments obligatoires
-        tbl.CLIENT_TYPEColumn.DefaultValue = 1
+        tbl.CLIENT_TYPEColumn.DefaultValue = MvcApplication.ClientType.User
         tbl.CLIENT_ACTIVEColumn.DefaultValue = True
         tbl.CLIENT_USER_NAMEColumn.Unique = True
         tbl.PASSWORD_MD5Column.DefaultValue = 0

@@ -90,7 +90,7 @@ Namespace CoursE.CoursE
 
 		Function Create() As ActionResult
 			Dim table As New coursedata.clientDataTable
-			table.CLIENT_TYPEColumn.DefaultValue = 1
+			table.CLIENT_TYPEColumn.DefaultValue = MvcApplication.ClientType.User
 			table.CLIENT_ACTIVEColumn.DefaultValue = True
 			table.CLIENT_USER_NAMEColumn.Unique = True
 			table.PASSWORD_MD5Column.DefaultValue = 0
