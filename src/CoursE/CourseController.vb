@@ -1,7 +1,4 @@
 Imports System.Web.Mvc
-Imports MvcApplication.Utility
-Imports MvcApplication
-Imports MvcApplication.SystemConstantConfig
 
 Namespace CoursE.CoursE
 Public Class CourseController

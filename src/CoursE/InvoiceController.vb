@@ -1,8 +1,5 @@
 Imports System.Web.Mvc
 Imports System.Web.Routing
-Imports MvcApplication.Utility
-Imports MvcApplication
-Imports MvcApplication.SystemConstantConfig
 
 
 Namespace CoursE.CoursE
